@@ -131,9 +131,9 @@ Public Class FormMain
         Dim reductionfactor As Integer
         Dim fac1, fac2 As Integer
 
-        fac1 = Math.Truncate(screenwidth / paintwidth)
-        fac2 = Math.Truncate(screenheight / paintheight)
-        reductionfactor = Math.Min(fac1, fac2)
+        fac1 = Math.Truncate(screenwidth / Math.Max(paintwidth, 1))
+        fac2 = Math.Truncate(screenheight / Math.Max(paintheight, 1))
+        reductionfactor = Math.Max(1, Math.Min(fac1, fac2))
         framewidth = framewidth * reductionfactor
         linewidth = linewidth * reductionfactor
         fieldheight = fieldheight * reductionfactor
@@ -265,10 +265,17 @@ Public Class FormMain
         If artForm.Focused Then
             artForm.ToolTip1.Hide(Me)
             SendKeys.SendWait("%{PRTSC}")
-            Dim clipboardItem As New Bitmap(My.Computer.Clipboard.GetImage())
-            artForm.SaveFileDialog1.FileName = thetext
-            If artForm.SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-                clipboardItem.Save(artForm.SaveFileDialog1.FileName, artForm.GetImageFormat)
+            Dim clipboardImage As Image = My.Computer.Clipboard.GetImage()
+            If clipboardImage Is Nothing Then
+                MsgBox("No SillyArt to save")
+            Else
+                Dim clipboardItem As New Bitmap(clipboardImage)
+                artForm.SaveFileDialog1.FileName = thetext
+                If artForm.SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    clipboardItem.Save(artForm.SaveFileDialog1.FileName, artForm.GetImageFormat)
+                End If
+                clipboardItem.Dispose()
+                clipboardImage.Dispose()
             End If
         Else
             MsgBox("No SillyArt to save")

@@ -8,6 +8,7 @@ Public Class artForm                        'In this form, the artwork will be m
 
   Private mouseOffset As Point              'variables for holding the offset of the artForm on the screen
   Private isMouseDown As Boolean = False    'variable for a toggle to remember whether the Mouse is pressed down or not
+  Private mainOffset As New Point(250, 0)   'offset of the artForm from FormMain in windowed mode, changed by dragging
 
   Private Sub artForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     prepareTooltips()                   'Assign tooltips to artForm, giving instructions
@@ -22,12 +23,12 @@ Public Class artForm                        'In this form, the artwork will be m
     ' The window is resized to paintwidth by paintheight on every repaint.
     Me.ClientSize = New Size(paintwidth, paintheight)    'Set window values
 
-    ' Every repaint also moves the window. In windowed mode it goes back beside FormMain, even
-    ' after the user has dragged it.
+    ' Every repaint also moves the window. In windowed mode it goes to its offset from FormMain,
+    ' beside it until the user drags it elsewhere.
     If (fullscreen) Then
       Me.SetDesktopLocation(0, 0)   'Set screen up to full
     Else
-      Me.SetDesktopLocation(FormMain.Location.X + 250, FormMain.Location.Y)    'Supposition: Formdimension of this.form > (250,400)
+      Me.SetDesktopLocation(FormMain.Location.X + mainOffset.X, FormMain.Location.Y + mainOffset.Y)    'Supposition: Formdimension of this.form > (250,400)
     End If      'In this section it is assured that the artForm, if it is on top (Alt-Tab) of the FOrmMain, fits on right side of the FormMain
 
     Dim thebrush As New SolidBrush(SystemColors.Control)      'Prepare brush
@@ -69,6 +70,7 @@ Public Class artForm                        'In this form, the artwork will be m
         pagraph.FillRectangle(thebrush, framehorz + (c * linewidth) + ((c - 1) * fieldwidth), framevert + (r * linewidth) + ((r - 1) * fieldheight), fieldwidth, fieldheight)  'drawing the fields
       Next
     Next    'For c As Integer = 1 To numcols
+    thebrush.Dispose()
   End Sub   'Sub artForm_Paint
 
 #Region "MOVE FORM"
@@ -80,6 +82,7 @@ Public Class artForm                        'In this form, the artwork will be m
       Dim mousePos As Point = Control.MousePosition         'The next position of the mouse is read
       mousePos.Offset(mouseOffset.X, mouseOffset.Y)         'The offset of the last position is calculated to the current mouse position
       Location = mousePos                                   'The location is set to the new position
+      If Not fullscreen Then mainOffset = New Point(Location.X - FormMain.Location.X, Location.Y - FormMain.Location.Y)
     End If
   End Sub
 
@@ -184,11 +187,18 @@ Public Class artForm                        'In this form, the artwork will be m
     ' straight back from it. The Refresh above makes sure the painting is fully drawn before the
     ' capture.
     SendKeys.SendWait("%{PRTSC}")   'Send Alt + PrintScreen
-    Dim b As Bitmap = New Bitmap(My.Computer.Clipboard.GetImage)    '=> copy image from clipboard to the object "Bitmap". The ALT Ctrl trick
+    Dim clipboardImage As Image = My.Computer.Clipboard.GetImage    'the capture can leave no image on the clipboard
+    If clipboardImage Is Nothing Then
+      MsgBox("No SillyArt to save")
+      Exit Sub
+    End If
+    Dim b As Bitmap = New Bitmap(clipboardImage)    '=> copy image from clipboard to the object "Bitmap". The ALT Ctrl trick
     SaveFileDialog1.FileName = thetext        'This is the suggested file name
     If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then      'Proceed only, if user's "Save" button has been hit
       b.Save(SaveFileDialog1.FileName, GetImageFormat)                '=> save the bitmap to the given file name, image format
     End If
+    b.Dispose()
+    clipboardImage.Dispose()
   End Sub   'Sub SaveToolStripMenuItem_Click
 
   Private Sub SaveToolStripMenuItem1_Click(ByVal sender As System.Object, _
@@ -197,11 +207,18 @@ Public Class artForm                        'In this form, the artwork will be m
     ' The tooltip is hidden before the capture.
     ToolTip1.Hide(Me)
     SendKeys.SendWait("%{PRTSC}")   'Send Alt + PrintScreen
-    Dim b As Bitmap = New Bitmap(My.Computer.Clipboard.GetImage)    '=> copy image from clipboard to the object "Bitmap". The ALT Ctrl trick
+    Dim clipboardImage As Image = My.Computer.Clipboard.GetImage    'the capture can leave no image on the clipboard
+    If clipboardImage Is Nothing Then
+      MsgBox("No SillyArt to save")
+      Exit Sub
+    End If
+    Dim b As Bitmap = New Bitmap(clipboardImage)    '=> copy image from clipboard to the object "Bitmap". The ALT Ctrl trick
     SaveFileDialog1.FileName = thetext        'This is the suggested file name
     If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then      'Proceed only, if user's "Save" button has been hit
       b.Save(SaveFileDialog1.FileName, GetImageFormat)                '=> save the bitmap to the given file name, image format
     End If
+    b.Dispose()
+    clipboardImage.Dispose()
   End Sub   'Sub SaveToolStripMenuItem1_Click
 
   Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, _

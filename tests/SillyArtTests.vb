@@ -72,14 +72,8 @@ Public Class SillyArtTests
 
     <Fact>
     Public Sub ColorPanel_TakesTheChosenColor()
-        ' The colour dialog's modal loop runs the timer, which answers the dialog, the last form opened, with OK.
-        Dim answer As New Timer With {.Interval = 200}
-        AddHandler answer.Tick, Sub()
-                                    answer.Stop()
-                                    Application.OpenForms(Application.OpenForms.Count - 1).DialogResult = DialogResult.OK
-                                End Sub
         main.ColorDialog1.Color = Color.Yellow
-        answer.Start()
+        AnswerTheNextDialog()
         InvokeEvent(main.colorframePanel, "OnClick")
         Assert.Equal(Color.Yellow.ToArgb(), main.colorframePanel.BackColor.ToArgb())
         Assert.Equal(Color.Yellow.ToArgb(), Painting().GetPixel(5, 5).ToArgb())
@@ -109,17 +103,30 @@ Public Class SillyArtTests
 
     <Fact>
     Public Sub Shrink_DividesEveryDimensionByOneWholeFactorToFitTheScreen()
-        screenwidth = 1280 : screenheight = 1024
-        numcols = 100 : numrows = 8
-        framewidth = 20 : linewidth = 4 : fieldwidth = 50 : fieldheight = 50
-        paintwidth = 2 * 20 + 100 * 50 + 101 * 4
-        paintheight = 2 * 20 + 8 * 50 + 9 * 4
+        SetAPictureBiggerThanTheScreen()
         main.scaledown()
         ' 5444 / 1280 gives the factor 5.
         Assert.Equal({4, 1, 10, 10}, {framewidth, linewidth, fieldwidth, fieldheight})
         Assert.Equal(2 * 4 + 100 * 10 + 101 * 1, paintwidth)
         Assert.True(paintwidth <= screenwidth AndAlso paintheight <= screenheight)
         Assert.Equal(4, framehorz)
+    End Sub
+
+    <Fact>
+    Public Sub FullScreen_KeepsAPictureThatWasNotShrunkAndAnEmptyOne()
+        ' The shrink prompt declined: the factor stays 1 and the picture is centred, cut at both sides.
+        SetAPictureBiggerThanTheScreen()
+        main.scaleup()
+        Assert.Equal({20, 4, 50, 50}, {framewidth, linewidth, fieldwidth, fieldheight})
+        Assert.Equal(20 + (1280 - 5444) \ 2, framehorz)
+
+        ' No text, no lines and no frame: nothing to scale.
+        getscreen()
+        main.clearButton.PerformClick()
+        main.linewidthTrackBar.Value = 0
+        main.framewidthTrackBar.Value = 0
+        main.fullscreenButton.PerformClick()
+        Assert.Equal(Screen.PrimaryScreen.WorkingArea.Size, Painting().Size)
     End Sub
 
     <Fact>
@@ -165,6 +172,13 @@ Public Class SillyArtTests
             formats.Add(forms.artForm.GetImageFormat())
         Next
         Assert.Equal({ImageFormat.Bmp, ImageFormat.Gif, ImageFormat.Jpeg, ImageFormat.Tiff}, formats)
+
+        ' Alt+PrintScreen captures nothing here, so the clipboard holds no image: each Save says
+        ' "No SillyArt to save".
+        For Each save As ToolStripMenuItem In {main.SaveToolStripMenuItem, forms.artForm.SaveToolStripMenuItem, forms.artForm.SaveToolStripMenuItem1}
+            AnswerTheNextDialog()
+            save.PerformClick()
+        Next
     End Sub
 
     <Fact>
@@ -187,6 +201,26 @@ Public Class SillyArtTests
         Assert.Equal("About SillyArt", about.Text)
         about.ButtonClose.PerformClick()
         Assert.True(about.IsDisposed)
+    End Sub
+
+    ' 100 columns of 50 by 50, lines of 4 and a frame of 20: 5444 wide on a 1280 by 1024 screen.
+    Private Shared Sub SetAPictureBiggerThanTheScreen()
+        screenwidth = 1280 : screenheight = 1024
+        numcols = 100 : numrows = 8
+        framewidth = 20 : linewidth = 4 : fieldwidth = 50 : fieldheight = 50
+        paintwidth = 2 * 20 + 100 * 50 + 101 * 4
+        paintheight = 2 * 20 + 8 * 50 + 9 * 4
+    End Sub
+
+    ' Starts a timer that the next modal dialog's loop runs, which answers that dialog, the last
+    ' form opened, with OK.
+    Private Shared Sub AnswerTheNextDialog()
+        Dim answer As New Timer With {.Interval = 200}
+        AddHandler answer.Tick, Sub()
+                                    answer.Stop()
+                                    Application.OpenForms(Application.OpenForms.Count - 1).DialogResult = DialogResult.OK
+                                End Sub
+        answer.Start()
     End Sub
 
     ' Raises a control's event as a click or a double click of the mouse does.
