@@ -12,7 +12,7 @@ Public Class artForm                        'In this form, the artwork will be m
 
   Private Sub artForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     prepareTooltips()                   'Assign tooltips to artForm, giving instructions
-    Me.SetDesktopLocation(FormMain.Location.X + 250, FormMain.Location.Y)    'Supposition: Formdimension of this.form > (250,400)
+    Me.SetDesktopLocation(FormMain.Location.X + mainOffset.X, FormMain.Location.Y + mainOffset.Y)    'Supposition: Formdimension of this.form > (250,400)
     'In this section it is assured that the artForm, if it is on top (Alt-Tab) of the FOrmMain, fits on right side of the FormMain
   End Sub     'Sub artForm_Load
 
