@@ -75,7 +75,7 @@ Public Class FormMain
         End If
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FormMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         SetDesktopLocation(20, 20)
         color0 = color0Panel.BackColor
         color1 = color1Panel.BackColor
