@@ -128,16 +128,16 @@ Public Class FormMain
     End Sub
 
     Public Sub scaleup()
-        Dim reductionfactor As Integer
+        Dim enlargementfactor As Integer
         Dim fac1, fac2 As Integer
 
         fac1 = Math.Truncate(screenwidth / Math.Max(paintwidth, 1))
         fac2 = Math.Truncate(screenheight / Math.Max(paintheight, 1))
-        reductionfactor = Math.Max(1, Math.Min(fac1, fac2))
-        framewidth = framewidth * reductionfactor
-        linewidth = linewidth * reductionfactor
-        fieldheight = fieldheight * reductionfactor
-        fieldwidth = fieldwidth * reductionfactor
+        enlargementfactor = Math.Max(1, Math.Min(fac1, fac2))
+        framewidth = framewidth * enlargementfactor
+        linewidth = linewidth * enlargementfactor
+        fieldheight = fieldheight * enlargementfactor
+        fieldwidth = fieldwidth * enlargementfactor
 
         paintwidth = 2 * framewidth + numcols * fieldwidth + (numcols + 1) * linewidth
         paintheight = 2 * framewidth + numrows * fieldheight + (numrows + 1) * linewidth
