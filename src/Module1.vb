@@ -29,7 +29,7 @@ Module Module1
         Dim scr As Screen = Screen.PrimaryScreen
         ' WorkingArea leaves out the taskbar, so these sizes can be smaller than the full primary
         ' screen.
-        screenwidth = CInt(scr.WorkingArea.Width.ToString)
-        screenheight = CInt(scr.WorkingArea.Height.ToString)
+        screenwidth = scr.WorkingArea.Width
+        screenheight = scr.WorkingArea.Height
     End Sub
 End Module
