@@ -46,9 +46,9 @@ Public Class artForm                        'In this form, the artwork will be m
     For c As Integer = 1 To numcols             'loop around columns of the paint
       For r As Integer = 1 To numrows           'loop around rows of the paint
 
-        ' When isHorizontal is False, thecells is read as (row, column), so its bounds must also
+        ' When ishorizontal is False, thecells is read as (row, column), so its bounds must also
         ' cover numrows in the first index.
-        If (isHorizontal) Then
+        If (ishorizontal) Then
           colorzahl = thecells(c, r)                'choose cell reference, either by columns or by rows
         Else
           colorzahl = thecells(r, c)      'choose cell reference, either by columns or by rows
